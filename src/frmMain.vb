@@ -113,7 +113,7 @@ Public Class frmMain
                     myTxt = myTxt & Space(myKey.Length)
                 End If
                 'decrypt subtracting myKey number
-                Do While myCCount < Len(myKey)
+                Do While myCCount < myLen
                     curASC = Asc(myTxt.Substring(myCCount, 1))
                     kASC = Asc(myKey.Substring(myCCount, 1))
                     newasc = curASC - kASC

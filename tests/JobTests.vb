@@ -85,6 +85,13 @@ Public Class JobTests
         Assert.Equal(12, encrypted.Length)
         Assert.Equal(Chr(Asc("H"c) + Asc("k"c)), encrypted(0))
         Assert.Equal("Hello World ", main.txtMessage.Text)
+
+        ' 200 characters and their pad pass the limit, which cuts only pad from the lower box
+        main.txtMessage.Text = New String("a"c, 200)
+        Assert.Equal("Error Message", MessageCaption(AddressOf main.EncryptToolStripMenuItem.PerformClick))
+        main.txtMessage.Text = ""
+        Assert.Null(MessageCaption(AddressOf main.DecryptToolStripMenuItem.PerformClick))
+        Assert.Equal(New String("a"c, 200), main.txtMessage.Text)
         Dim keyShownAgain As String = Nothing
         Answering(Sub(dialog)
                       keyShownAgain = CType(dialog, frmKey).txtKey.Text
