@@ -1,6 +1,6 @@
 Public Class frmRegister
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnWeb.Click
+    Private Sub btnWeb_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnWeb.Click
         Dim str As String = "http://www.vendor.example/software/enCryptMeWeb.php?action=menu"
         ' Opens Internet Explorer by name, not the default browser.
         Process.Start("IExplore", str)
