@@ -31,8 +31,8 @@ Public Class frmMain
     Private Sub EncryptToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EncryptToolStripMenuItem.Click
         'called by the user clicking on menu strip  encrypt option
         'initialize needed variables
-        Dim myC, myTxt, myChunk, curASC, charToAdd As String
-        Dim myCount, myLen, myCCount, kASC, newasc As Integer
+        Dim myC, myTxt, myChunk, charToAdd As String
+        Dim myCount, myLen, myCCount, curASC, kASC, newasc As Integer
         Try
             If myKey = Nothing Then
                 MsgBox("Please click on the menu key to enter your encryption/decryption key before clicking on Encrypt", vbOKOnly, "No encryption/decryption key entered")
@@ -69,8 +69,7 @@ Public Class frmMain
                 Loop
                 myC = myC & charToAdd
                 'get the remaining portion of the input string
-                curASC = myTxt.Substring(myLen, Len(RTrim(myTxt)) - myLen)
-                myTxt = curASC
+                myTxt = myTxt.Substring(myLen, Len(RTrim(myTxt)) - myLen)
             Loop
             'set the output to whatever the encryption is
             txtCMessage.Text = myC
@@ -82,8 +81,8 @@ Public Class frmMain
     Private Sub DecryptToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DecryptToolStripMenuItem.Click
         'called by the user clicking on menu strip decrypt option
         'declare all the variables needed
-        Dim myC, myTxt, myChunk, curASC, charToAdd As String
-        Dim myCount, myLen, myCCount, kASC, newasc As Integer
+        Dim myC, myTxt, myChunk, charToAdd As String
+        Dim myCount, myLen, myCCount, curASC, kASC, newasc As Integer
         Try
 
             If myKey = Nothing Then
@@ -123,8 +122,7 @@ Public Class frmMain
                 'add whatever was found in the new addition
                 myC = myC & charToAdd
                 'get the remaining portion of the input string
-                curASC = myTxt.Substring(myLen, Len(RTrim(myTxt)) - myLen)
-                myTxt = curASC
+                myTxt = myTxt.Substring(myLen, Len(RTrim(myTxt)) - myLen)
             Loop
             'get the whole decrypted value
             txtMessage.Text = myC
