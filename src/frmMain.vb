@@ -31,8 +31,8 @@ Public Class frmMain
     Private Sub EncryptToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EncryptToolStripMenuItem.Click
         'called by the user clicking on menu strip  encrypt option
         'initialize needed variables
-        Dim myC, myTxt, myChunk, charToAdd As String
-        Dim myCount, myLen, myCCount, curASC, kASC, newasc As Integer
+        Dim myC, myTxt, charToAdd As String
+        Dim myLen, myCCount, curASC, kASC, newasc As Integer
         Try
             If myKey = Nothing Then
                 MsgBox("Please click on the menu key to enter your encryption/decryption key before clicking on Encrypt", vbOKOnly, "No encryption/decryption key entered")
@@ -43,15 +43,12 @@ Public Class frmMain
                 Exit Sub
             End If
             'initialize variables
-            myCount = 0
             myLen = Len(myKey)
             'set the txtMessage with variable lengh time key length has numbers
             myTxt = txtMessage.Text & Space(2 * myLen)
             myC = ""
             Do While Len(myTxt) > 0
-                myCount = myCount + 1
                 If Len(RTrim(myTxt)) < myLen Then myLen = Len(RTrim(myTxt))
-                myChunk = myTxt.Substring(0, myLen)
                 myCCount = 0
                 'set new character
                 charToAdd = ""
@@ -81,8 +78,8 @@ Public Class frmMain
     Private Sub DecryptToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DecryptToolStripMenuItem.Click
         'called by the user clicking on menu strip decrypt option
         'declare all the variables needed
-        Dim myC, myTxt, myChunk, charToAdd As String
-        Dim myCount, myLen, myCCount, curASC, kASC, newasc As Integer
+        Dim myC, myTxt, charToAdd As String
+        Dim myLen, myCCount, curASC, kASC, newasc As Integer
         Try
 
             If myKey = Nothing Then
@@ -94,16 +91,13 @@ Public Class frmMain
                 Exit Sub
             End If
             'initialize variables
-            myCount = 0
-            'get both the length of the myKey
+            'get the length of the myKey
             myLen = Len(myKey)
             myTxt = txtCMessage.Text & Space(2 * myLen)
             myC = ""
             'loop through the complete input string
             Do While Len(myTxt) > 0
-                myCount = myCount + 1
                 If Len(RTrim(myTxt)) < myLen Then myLen = Len(RTrim(myTxt))
-                myChunk = myTxt.Substring(0, myLen)
                 myCCount = 0
                 'initialize the decrypted chars of this block
                 charToAdd = ""
