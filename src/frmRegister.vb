@@ -1,9 +1,9 @@
 Public Class frmRegister
 
     Private Sub btnWeb_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnWeb.Click
-        Dim str As String = "http://www.vendor.example/software/enCryptMeWeb.php?action=menu"
+        Dim url As String = "http://www.vendor.example/software/enCryptMeWeb.php?action=menu"
         ' Opens Internet Explorer by name, not the default browser.
-        Process.Start("IExplore", str)
+        Process.Start("IExplore", url)
 
     End Sub
 
